@@ -1,0 +1,57 @@
+Partial Class Form2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button14 As Button
+    Friend WithEvents Button33 As Button
+    Friend WithEvents Button32 As Button
+    Friend WithEvents Button15 As Button
+    Friend WithEvents Button31 As Button
+    Friend WithEvents Button30 As Button
+    Friend WithEvents Button16 As Button
+    Friend WithEvents Button29 As Button
+    Friend WithEvents Button28 As Button
+    Friend WithEvents Button17 As Button
+    Friend WithEvents Button27 As Button
+    Friend WithEvents Button26 As Button
+    Friend WithEvents Button18 As Button
+    Friend WithEvents Button24 As Button
+    Friend WithEvents Button19 As Button
+    Friend WithEvents Button23 As Button
+    Friend WithEvents Button22 As Button
+    Friend WithEvents Button20 As Button
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents Picturecolor As PictureBox
+    Friend WithEvents Labelfullname As Label
+    Friend WithEvents Labelam As Label
+    Friend WithEvents Label184 As Label
+    Friend WithEvents Labelan As Label
+    Friend WithEvents Label182 As Label
+    Friend WithEvents Labelname As Label
+    Friend WithEvents Label190 As Label
+    Friend WithEvents Label189 As Label
+    Friend WithEvents Label188 As Label
+    Friend WithEvents Label187 As Label
+    Friend WithEvents Button37 As Button
+    Friend WithEvents Button34 As Button
+    Friend WithEvents Button53 As Button
+    Friend WithEvents Button52 As Button
+    Friend WithEvents Button35 As Button
+    Friend WithEvents Button51 As Button
+    Friend WithEvents Button50 As Button
+    Friend WithEvents Button36 As Button
+    Friend WithEvents Button49 As Button
+    Friend WithEvents Button48 As Button
+    Friend WithEvents Button47 As Button
+    Friend WithEvents Button46 As Button
+    Friend WithEvents Button38 As Button
+    Friend WithEvents Button45 As Button
+    Friend WithEvents Button44 As Button
+    Friend WithEvents Button39 As Button
+    Friend WithEvents Button43 As Button
+    Friend WithEvents Button42 As Button
+    Friend WithEvents Button40 As Button
+    Friend WithEvents Button41 As Button
+    Friend WithEvents Button54 As Button
+    Friend WithEvents Button63 As Button
+    Friend WithEvents Button64 As Button
+End Class
