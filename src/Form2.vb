@@ -39,11 +39,47 @@ Partial Public Class Form2
     Friend WithEvents Panel15 As System.Windows.Forms.Panel
     Friend WithEvents Button98 As System.Windows.Forms.Button
     Friend WithEvents Label185 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
 
     Dim Fwidth As Integer
     Dim Fheight As Integer
 
     Dim mylook2 As Integer
+
+    ' True while the tiles show their group colours. Label185_Click flips it.
+    Dim acolor As Boolean = False
+
+    Public Sub New()
+        InitializeComponent()
+        Fwidth = Screen.PrimaryScreen.WorkingArea.Width
+        Fheight = Screen.PrimaryScreen.WorkingArea.Height
+        AddHandler Me.Load, AddressOf Form2_Load
+        AddHandler Me.FormClosing, AddressOf Form2_FormClosing
+    End Sub
+
+    ''' <summary>
+    ''' Reads the newest version number from My.Settings.UpdateUrl and shows Panel15 only when it
+    ''' is newer than this program's. No answer, or an answer that is not a version, leaves the
+    ''' panel hidden.
+    ''' </summary>
+    Private Sub CheckForUpdates()
+        Dim published As Version = Nothing
+        Try
+            Using client As New System.Net.WebClient()
+                Version.TryParse(client.DownloadString(My.Settings.UpdateUrl).Trim(), published)
+            End Using
+        Catch ex As System.Net.WebException
+        End Try
+        Panel15.Visible = published IsNot Nothing AndAlso published > My.Application.Info.Version
+    End Sub
+
+    Private Sub Button98_Click(sender As Object, e As EventArgs) Handles Button98.Click
+        enurl = My.Settings.DownloadUrl
+        WebBrowser1.Navigate(enurl)
+        Panelwhat.Visible = True
+    End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs)
         Me.Close()
