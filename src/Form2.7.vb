@@ -897,4 +897,10 @@ Partial Public Class Form2
         WebBrowser1.Navigate(enurl)
         Panelwhat.Visible = True
     End Sub
+
+    Private Sub Button90_Click(sender As Object, e As EventArgs) Handles Button90.Click
+        enurl = "http://en.m.wikipedia.org/wiki/Ununoctium"
+        WebBrowser1.Navigate(enurl)
+        Panelwhat.Visible = True
+    End Sub
 End Class

@@ -71,6 +71,7 @@ Partial Public Class Form2
                 Version.TryParse(client.DownloadString(My.Settings.UpdateUrl).Trim(), published)
             End Using
         Catch ex As System.Net.WebException
+            ' Nothing answered: the panel stays hidden.
         End Try
         Panel15.Visible = published IsNot Nothing AndAlso published > My.Application.Info.Version
     End Sub

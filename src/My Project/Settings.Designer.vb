@@ -52,28 +52,22 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8000/version.txt")>
-        Public Property UpdateUrl() As String
+        Public ReadOnly Property UpdateUrl() As String
             Get
                 Return CType(Me("UpdateUrl"), String)
             End Get
-            Set
-                Me("UpdateUrl") = Value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8000/")>
-        Public Property DownloadUrl() As String
+        Public ReadOnly Property DownloadUrl() As String
             Get
                 Return CType(Me("DownloadUrl"), String)
             End Get
-            Set
-                Me("DownloadUrl") = Value
-            End Set
         End Property
     End Class
 End Namespace
