@@ -50,7 +50,7 @@ Partial Public Class Form2
     ''' <summary>
     ''' Switches the group colours on the element tiles on or off.
     ''' </summary>
-    Private Sub Label185_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label185_Click(sender As System.Object, e As System.EventArgs) Handles CheckBox1.CheckedChanged
         ' acolor records whether the group colours are on. Each branch flips it after painting, so
         ' repeated clicks alternate between colorfull and uncolorfull. If acolor starts False, the
         ' first click turns colouring on.

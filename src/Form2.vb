@@ -193,4 +193,89 @@ Partial Public Class Form2
         Label186.BackColor = Color.Transparent
     End Sub
 
+    Private Sub Label186_Click(sender As Object, e As EventArgs) Handles Label186.Click
+        enurl = "http://m.facebook.com"
+        WebBrowser1.Navigate(enurl)
+        Panelwhat.Visible = True
+    End Sub
+
+    Private Sub CheckBox1_MouseHover(sender As Object, e As EventArgs) Handles CheckBox1.MouseHover
+        CheckBox1.BackColor = Color.DarkGray
+    End Sub
+
+    Private Sub CheckBox1_MouseLeave(sender As Object, e As EventArgs) Handles CheckBox1.MouseLeave
+        CheckBox1.BackColor = Color.Transparent
+    End Sub
+
+    ''' <summary>
+    ''' PictureBoxapp flips CheckBox2, and the menu follows it.
+    ''' </summary>
+    Private Sub CheckBox2_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox2.CheckedChanged
+        Panelstyle.Visible = CheckBox2.Checked
+    End Sub
+
+    Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
+        Me.WindowState = FormWindowState.Minimized
+    End Sub
+
+    Private Sub PictureBox3_MouseHover(sender As Object, e As EventArgs) Handles PictureBox3.MouseHover
+        PictureBox3.BackColor = Color.Black
+    End Sub
+
+    Private Sub PictureBox3_MouseLeave(sender As Object, e As EventArgs) Handles PictureBox3.MouseLeave
+        PictureBox3.BackColor = Color.Transparent
+    End Sub
+
+    Private Sub PictureBox7_Click(sender As Object, e As EventArgs) Handles PictureBox7.Click
+        Panelwhat.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' The legend opens each group's article the way a tile opens its element's.
+    ''' </summary>
+    Private Sub Label187_Click(sender As Object, e As EventArgs) Handles Label187.Click
+        enurl = "http://en.m.wikipedia.org/wiki/Metal"
+        WebBrowser1.Navigate(enurl)
+        Panelwhat.Visible = True
+    End Sub
+
+    Private Sub Label188_Click(sender As Object, e As EventArgs) Handles Label188.Click
+        enurl = "http://en.m.wikipedia.org/wiki/Nonmetal"
+        WebBrowser1.Navigate(enurl)
+        Panelwhat.Visible = True
+    End Sub
+
+    Private Sub Label189_Click(sender As Object, e As EventArgs) Handles Label189.Click
+        enurl = "http://en.m.wikipedia.org/wiki/Metalloid"
+        WebBrowser1.Navigate(enurl)
+        Panelwhat.Visible = True
+    End Sub
+
+    Private Sub Label190_Click(sender As Object, e As EventArgs) Handles Label190.Click
+        enurl = "http://en.m.wikipedia.org/wiki/Noble_gas"
+        WebBrowser1.Navigate(enurl)
+        Panelwhat.Visible = True
+    End Sub
+
+    Private Sub Legend_MouseHover(sender As Object, e As EventArgs) Handles Label187.MouseHover, Label188.MouseHover, Label189.MouseHover, Label190.MouseHover
+        CType(sender, Label).BackColor = Color.DarkGray
+    End Sub
+
+    ' MouseLeave puts back each label's group colour from the designer.
+    Private Sub Label187_MouseLeave(sender As Object, e As EventArgs) Handles Label187.MouseLeave
+        Label187.BackColor = Color.FromArgb(153, 204, 0)
+    End Sub
+
+    Private Sub Label188_MouseLeave(sender As Object, e As EventArgs) Handles Label188.MouseLeave
+        Label188.BackColor = Color.FromArgb(255, 68, 68)
+    End Sub
+
+    Private Sub Label189_MouseLeave(sender As Object, e As EventArgs) Handles Label189.MouseLeave
+        Label189.BackColor = Color.FromArgb(51, 181, 229)
+    End Sub
+
+    Private Sub Label190_MouseLeave(sender As Object, e As EventArgs) Handles Label190.MouseLeave
+        Label190.BackColor = Color.FromArgb(170, 102, 204)
+    End Sub
+
 End Class
