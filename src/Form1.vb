@@ -9,4 +9,10 @@ Public Class Form1
         Me.Visible = False
     End Sub
 
+    Private Sub Form1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        ' The program ends with this window, so close the table too: Fullsize only hid it, and it
+        ' saves the chosen theme as it closes.
+        Form2.Close()
+    End Sub
+
 End Class

@@ -319,7 +319,7 @@ Partial Public Class Form2
         Labelname.Text = "Li"
         Labelfullname.Text = "Lithium"
         Labelan.Text = "3"
-        Labelam.Text = "6.9412"
+        Labelam.Text = "6.941"
         Picturecolor.BackColor = Color.FromArgb(153, 204, 0)
     End Sub
 
@@ -382,7 +382,7 @@ Partial Public Class Form2
         Labelname.Text = "Mg"
         Labelfullname.Text = "Magnesium"
         Labelan.Text = "12"
-        Labelam.Text = "24.3051"
+        Labelam.Text = "24.305"
         Picturecolor.BackColor = Color.FromArgb(153, 204, 0)
     End Sub
 
@@ -390,7 +390,7 @@ Partial Public Class Form2
         Labelname.Text = "Ca"
         Labelfullname.Text = "Calcium"
         Labelan.Text = "20"
-        Labelam.Text = "40.0784"
+        Labelam.Text = "40.078"
         Picturecolor.BackColor = Color.FromArgb(153, 204, 0)
     End Sub
 
@@ -406,7 +406,7 @@ Partial Public Class Form2
         Labelname.Text = "Ba"
         Labelfullname.Text = "Barium"
         Labelan.Text = "56"
-        Labelam.Text = "137.3277"
+        Labelam.Text = "137.327"
         Picturecolor.BackColor = Color.FromArgb(153, 204, 0)
     End Sub
 
@@ -456,7 +456,7 @@ Partial Public Class Form2
         Labelname.Text = "Ti"
         Labelfullname.Text = "Titanium"
         Labelan.Text = "22"
-        Labelam.Text = "47.8671"
+        Labelam.Text = "47.867"
         Picturecolor.BackColor = Color.FromArgb(153, 204, 0)
     End Sub
 

@@ -913,7 +913,7 @@ Partial Class Form2
         '
         'Label189
         '
-        Me.Label189.BackColor = System.Drawing.Color.FromArgb(CType(CType(51, Byte), Integer), CType(CType(181, Byte), Integer), CType(CType(229, Byte), Integer))
+        Me.Label189.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(68, Byte), Integer), CType(CType(68, Byte), Integer))
         Me.Label189.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Label189.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Label189.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -927,7 +927,7 @@ Partial Class Form2
         '
         'Label188
         '
-        Me.Label188.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(68, Byte), Integer), CType(CType(68, Byte), Integer))
+        Me.Label188.BackColor = System.Drawing.Color.FromArgb(CType(CType(51, Byte), Integer), CType(CType(181, Byte), Integer), CType(CType(229, Byte), Integer))
         Me.Label188.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Label188.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Label188.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -1298,7 +1298,7 @@ Partial Class Form2
         Me.Button6.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Gold
         Me.Button6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button6.Font = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Bold)
-        Me.Button6.Location = New System.Drawing.Point(123, 445)
+        Me.Button6.Location = New System.Drawing.Point(123, 487)
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(40, 40)
         Me.Button6.TabIndex = 5
@@ -1378,7 +1378,7 @@ Partial Class Form2
         Me.Button5.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Gold
         Me.Button5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button5.Font = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Bold)
-        Me.Button5.Location = New System.Drawing.Point(123, 487)
+        Me.Button5.Location = New System.Drawing.Point(123, 445)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(40, 40)
         Me.Button5.TabIndex = 4

@@ -267,11 +267,11 @@ Partial Public Class Form2
     End Sub
 
     Private Sub Label188_MouseLeave(sender As Object, e As EventArgs) Handles Label188.MouseLeave
-        Label188.BackColor = Color.FromArgb(255, 68, 68)
+        Label188.BackColor = Color.FromArgb(51, 181, 229)
     End Sub
 
     Private Sub Label189_MouseLeave(sender As Object, e As EventArgs) Handles Label189.MouseLeave
-        Label189.BackColor = Color.FromArgb(51, 181, 229)
+        Label189.BackColor = Color.FromArgb(255, 68, 68)
     End Sub
 
     Private Sub Label190_MouseLeave(sender As Object, e As EventArgs) Handles Label190.MouseLeave

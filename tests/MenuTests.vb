@@ -29,6 +29,13 @@ Public Class MenuTests
     Sub LegendOpensItsGroupAndKeepsItsColour()
         Run(Sub()
                 Dim table = ShowTable()
+                ' Oxygen's swatch shows the non-metal colour, which the legend keeps after a hover.
+                Dim nonmetal = Find(Of Label)(table, "Label188")
+                Raise(nonmetal, "MouseHover")
+                Raise(nonmetal, "MouseLeave")
+                Raise(Find(Of Button)(table, "Button72"), "MouseHover")
+                Assert.Equal(nonmetal.BackColor, Find(Of PictureBox)(table, "Picturecolor").BackColor)
+
                 Dim inert = Find(Of Label)(table, "Label190")
                 Raise(inert, "MouseHover")
                 Assert.Equal(Color.DarkGray, inert.BackColor)

@@ -14,6 +14,17 @@ Public Class TableTests
     End Sub
 
     <Fact>
+    Sub ClosingTheMainWindowAfterFullsizeSavesTheTheme()
+        Run(Sub()
+                Dim table = ShowTable()
+                Find(Of Button)(table, "Button95").PerformClick()
+                Raise(Find(Of Label)(table, "Label183"), "Click")
+                Forms.Form1.Close()
+                Assert.Equal(5, Settings.stylelook2)
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub ThemeRestylesTilesAndIsSavedForTheNextTable()
         Run(Sub()
                 Dim table = ShowTable()
@@ -53,8 +64,12 @@ Public Class TableTests
                 Assert.Equal("Li", Find(Of Label)(table, "Labelname").Text)
                 Assert.Equal("Lithium", Find(Of Label)(table, "Labelfullname").Text)
                 Assert.Equal("3", Find(Of Label)(table, "Labelan").Text)
-                Assert.Equal("6.9412", Find(Of Label)(table, "Labelam").Text)
+                Assert.Equal("6.941", Find(Of Label)(table, "Labelam").Text)
                 Assert.Equal(Color.FromArgb(153, 204, 0), Find(Of PictureBox)(table, "Picturecolor").BackColor)
+
+                ' Rb (Button5) sits in Sr's row, and Cs (Button6) in Ba's.
+                Assert.Equal(Find(Of Button)(table, "Button11").Top, Find(Of Button)(table, "Button5").Top)
+                Assert.Equal(Find(Of Button)(table, "Button12").Top, Find(Of Button)(table, "Button6").Top)
             End Sub)
     End Sub
 
