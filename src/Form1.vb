@@ -10,9 +10,9 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        ' The program ends with this window, so close the table too: Fullsize only hid it, and it
+        ' The program ends with this window, so close the table too if Fullsize hid it: the table
         ' saves the chosen theme as it closes.
-        Form2.Close()
+        If Not Form2.Visible Then Form2.Close()
     End Sub
 
 End Class

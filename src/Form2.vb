@@ -76,6 +76,14 @@ Partial Public Class Form2
         Panel15.Visible = published IsNot Nothing AndAlso published > My.Application.Info.Version
     End Sub
 
+    ''' <summary>
+    ''' The main window is hidden while the table is up, so the program would run on unseen when the
+    ''' table is closed other than by its close button (Alt+F4, say). Close the main window too.
+    ''' </summary>
+    Private Sub Form2_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        If Not Form1.Visible Then Form1.Close()
+    End Sub
+
     Private Sub Button98_Click(sender As Object, e As EventArgs) Handles Button98.Click
         enurl = My.Settings.DownloadUrl
         WebBrowser1.Navigate(enurl)

@@ -14,6 +14,16 @@ Public Class TableTests
     End Sub
 
     <Fact>
+    Sub ClosingTheTableOtherwiseThanByItsButtonEndsTheProgram()
+        Run(Sub()
+                Dim table = ShowTable()
+                Dim main = Forms.Form1
+                table.Close()
+                Assert.True(main.IsDisposed)
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub ClosingTheMainWindowAfterFullsizeSavesTheTheme()
         Run(Sub()
                 Dim table = ShowTable()
