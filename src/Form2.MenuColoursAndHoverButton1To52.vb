@@ -12,7 +12,7 @@ Partial Public Class Form2
 
     Private Sub Button93_Click(sender As System.Object, e As System.EventArgs) Handles Button93.Click
         mylook2 = 3
-        itometostyle()
+        itomatostyle()
     End Sub
 
     Private Sub Button94_Click(sender As System.Object, e As System.EventArgs) Handles Button94.Click
@@ -50,16 +50,16 @@ Partial Public Class Form2
     ''' <summary>
     ''' Switches the group colours on the element tiles on or off.
     ''' </summary>
-    Private Sub Label185_Click(sender As System.Object, e As System.EventArgs) Handles CheckBox1.CheckedChanged
-        ' acolor records whether the group colours are on. Each branch flips it after painting, so
-        ' repeated clicks alternate between colorfull and uncolorfull. If acolor starts False, the
-        ' first click turns colouring on.
-        If acolor = False Then
+    Private Sub CheckBox1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox1.CheckedChanged
+        ' tilesColored records whether the group colours are on. Each branch flips it after painting,
+        ' so repeated clicks alternate between colorfull and uncolorfull. If tilesColored starts False,
+        ' the first click turns colouring on.
+        If tilesColored = False Then
             colorfull()
-            acolor = True
-        ElseIf acolor = True Then
+            tilesColored = True
+        ElseIf tilesColored = True Then
             uncolorfull()
-            acolor = False
+            tilesColored = False
         End If
     End Sub
     Private Sub colorfull()
@@ -305,8 +305,8 @@ Partial Public Class Form2
         ' Masses are kept as strings so they display exactly as written. Nothing here parses them,
         ' so the number of decimal places varies from element to element.
         Labelam.Text = "1.00794"
-        ' The swatch is set on every hover whatever acolor is, so the panel shows the group colour
-        ' even while the tiles are transparent.
+        ' The swatch is set on every hover whatever tilesColored is, so the panel shows the group
+        ' colour even while the tiles are transparent.
         Picturecolor.BackColor = Color.FromArgb(51, 181, 229)
     End Sub
 

@@ -7,7 +7,7 @@ Partial Public Class Form2
     ''' Applies the salmon theme: background bg4, WhiteSmoke text on every button, and a salmon
     ''' hover colour.
     ''' </summary>
-    Private Sub itometostyle()
+    Private Sub itomatostyle()
 
         'Sets background
         Me.BackgroundImage = My.Resources.bg4

@@ -48,8 +48,8 @@ Partial Public Class Form2
 
     Dim mylook2 As Integer
 
-    ' True while the tiles show their group colours. Label185_Click flips it.
-    Dim acolor As Boolean = False
+    ' True while the tiles show their group colours. CheckBox1_CheckedChanged flips it.
+    Dim tilesColored As Boolean = False
 
     Public Sub New()
         InitializeComponent()
@@ -120,7 +120,7 @@ Partial Public Class Form2
         ElseIf My.Settings.stylelook2 = 2 Then
             fielddevstyle()
         ElseIf My.Settings.stylelook2 = 3 Then
-            itometostyle()
+            itomatostyle()
         ElseIf My.Settings.stylelook2 = 4 Then
             icoralstyle()
         ElseIf My.Settings.stylelook2 = 5 Then
